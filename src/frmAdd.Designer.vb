@@ -78,7 +78,6 @@ Partial Class frmAdd
         Me.txAuthor.BackColor = System.Drawing.SystemColors.Window
         Me.txAuthor.Location = New System.Drawing.Point(81, 87)
         Me.txAuthor.Name = "txAuthor"
-        Me.txAuthor.ReadOnly = True
         Me.txAuthor.Size = New System.Drawing.Size(418, 21)
         Me.txAuthor.TabIndex = 2
         '

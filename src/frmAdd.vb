@@ -38,8 +38,8 @@ Public Class frmAdd
 
     Private Sub btSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAdd.Click
         If Trim(txDanhNgon.Text) <> "" Then
-            ' An empty author makes the click do nothing, with no message; txAuthor is read-only,
-            ' so only code can fill it.
+            ' An empty author makes the click do nothing, with no message; the user types the
+            ' author in txAuthor.
             If Trim(txAuthor.Text) <> "" Then
 
                 Call AddNew()
