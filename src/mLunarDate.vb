@@ -77,7 +77,7 @@ Module mLunarDate
         info.sMonthCanChi = sCan((lunarYear * 12 + lunarMonth + 3) Mod 10) & " " & sChi((lunarMonth + 1) Mod 12)
         info.sDayCanChi = sCan((jd + 9) Mod 10) & " " & sChi((jd + 1) Mod 12)
         info.sHourCanChi = sCan(((jd - 1) * 2) Mod 10) & " " & sChi(0)
-        info.sTietKhi = sTerm(Int(SunLongitude(jd - 0.5 - timeZone / 24) / Math.PI * 12))
+        info.sTietKhi = sTerm(Int(SunAtDayStart(jd, timeZone) / Math.PI * 12))
         Return info
     End Function
 
@@ -146,10 +146,17 @@ Module mLunarDate
     End Function
 
     ''' <summary>
+    ''' The sun's longitude in radians at the start (local midnight) of local day dayNumber.
+    ''' </summary>
+    Private Function SunAtDayStart(ByVal dayNumber As Integer, ByVal timeZone As Double) As Double
+        Return SunLongitude(dayNumber - 0.5 - timeZone / 24)
+    End Function
+
+    ''' <summary>
     ''' The major solar term, 0 to 11 of 30 degrees each, at the start of local day dayNumber.
     ''' </summary>
     Private Function MajorTerm(ByVal dayNumber As Integer, ByVal timeZone As Double) As Integer
-        Return Int(SunLongitude(dayNumber - 0.5 - timeZone / 24) / Math.PI * 6)
+        Return Int(SunAtDayStart(dayNumber, timeZone) / Math.PI * 6)
     End Function
 
     ''' <summary>

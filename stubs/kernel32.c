@@ -151,38 +151,20 @@ static int same_name(const wchar16 *s, size_t n, const wchar16 *name) {
     return 1;
 }
 
+/* The line's "[section]" header after its leading spaces, or NULL where it is none. */
+static const wchar16 *header_of(const wchar16 *l) {
+    while (wspace(*l)) l++;
+    return *l == '[' ? l : NULL;
+}
+
 /* The section's header line, or -1. */
 static int find_section(Profile *pf, const wchar16 *section) {
     for (int i = 0; i < pf->count; i++) {
-        const wchar16 *l = pf->lines[i];
-        while (wspace(*l)) l++;
-        if (*l != '[') continue;
+        const wchar16 *l = header_of(pf->lines[i]);
+        if (!l) continue;
         size_t n = 0;
         while (l[1 + n] && l[1 + n] != ']') n++;
         if (same_name(l + 1, n, section)) return i;
-    }
-    return -1;
-}
-
-static int is_header(const wchar16 *l) {
-    while (wspace(*l)) l++;
-    return *l == '[';
-}
-
-/* The key's line within the section that starts at line head, or -1; *end is set to the line
- * after the section's last non-blank line. */
-static int find_key(Profile *pf, int head, const wchar16 *key, int *end) {
-    *end = head + 1;
-    for (int i = head + 1; i < pf->count && !is_header(pf->lines[i]); i++) {
-        const wchar16 *l = pf->lines[i];
-        const wchar16 *eq = l;
-        while (*eq && *eq != '=') eq++;
-        if (*eq && same_name(l, eq - l, key)) return i;
-        for (const wchar16 *p = l; *p; p++)
-            if (!wspace(*p)) {
-                *end = i + 1;
-                break;
-            }
     }
     return -1;
 }
@@ -192,6 +174,23 @@ static size_t wcspan_eq(const wchar16 *l) {
     size_t n = 0;
     while (l[n] && l[n] != '=') n++;
     return n;
+}
+
+/* The key's line within the section that starts at line head, or -1; *end is set to the line
+ * after the section's last non-blank line. */
+static int find_key(Profile *pf, int head, const wchar16 *key, int *end) {
+    *end = head + 1;
+    for (int i = head + 1; i < pf->count && !header_of(pf->lines[i]); i++) {
+        const wchar16 *l = pf->lines[i];
+        size_t kn = wcspan_eq(l);
+        if (l[kn] && same_name(l, kn, key)) return i;
+        for (const wchar16 *p = l; *p; p++)
+            if (!wspace(*p)) {
+                *end = i + 1;
+                break;
+            }
+    }
+    return -1;
 }
 
 /* A "key=value" line from the key's first kn characters. */
@@ -216,8 +215,7 @@ static wchar16 *lookup(const char *section8, const char *key8, const char *file)
     free(key);
     if (line >= 0) {
         const wchar16 *v = pf.lines[line];
-        while (*v != '=') v++;
-        v++;
+        v += wcspan_eq(v) + 1;
         while (wspace(*v)) v++;
         size_t n = wlen(v);
         while (n && wspace(v[n - 1])) n--;
