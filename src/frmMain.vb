@@ -46,7 +46,7 @@ Public Class frmMain
 
     Private Sub mnuDanhNgon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDanhNgon.Click
         If modConnect.bExist() Then
-            frmAdd.Show()
+            frmAdd.ShowDialog()
         Else
             MsgBox("Không tìm thấy tập tin dữ liệu telbeZa_Calendar_data.mdb!", MsgBoxStyle.Exclamation, "Thông báo!")
         End If

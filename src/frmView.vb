@@ -48,6 +48,6 @@ Public Class frmView
     Private Sub btTim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btTim.Click
         ' The count is negative when the end date is before the start date; from day 1 to day 3 of
         ' a month gives 2.
-        txKC.Text = "Khoảng cách từ ngày " & DTP1.Value.Day & "/" & DTP1.Value.Month & "/" & DTP1.Value.Year & " đến " & DTP2.Value.Day & "/" & DTP2.Value.Month & "/" & DTP2.Value.Year & " là " & DateDiff("d", DTP1.Value, DTP2.Value) & " ngày."
+        txKC.Text = "Khoảng cách từ ngày " & DTP1.Value.Day & "/" & DTP1.Value.Month & "/" & DTP1.Value.Year & " đến " & DTP2.Value.Day & "/" & DTP2.Value.Month & "/" & DTP2.Value.Year & " là " & DateDiff("d", DTP1.Value.Date, DTP2.Value.Date) & " ngày."
     End Sub
 End Class

@@ -59,12 +59,13 @@ Public Class FormsTests
     Public Sub DaysBetweenTwoDates()
         Dim view As New frmView
         view.Show()
-        view.DTP1.Value = New Date(2026, 3, 1)
-        view.DTP2.Value = New Date(2026, 3, 3)
+        ' Picking a day keeps each picker's time of day; "Từ" is made after "Đến", so its time is later.
+        view.DTP1.Value = New Date(2026, 3, 1, 10, 0, 1)
+        view.DTP2.Value = New Date(2026, 3, 3, 10, 0, 0)
         view.btTim.PerformClick()
         Assert.EndsWith("là 2 ngày.", view.txKC.Text)
-        view.DTP1.Value = New Date(2026, 3, 3)
-        view.DTP2.Value = New Date(2026, 3, 1)
+        view.DTP1.Value = New Date(2026, 3, 3, 10, 0, 1)
+        view.DTP2.Value = New Date(2026, 3, 1, 10, 0, 0)
         view.btTim.PerformClick()
         Assert.EndsWith("là -2 ngày.", view.txKC.Text)
         view.Close()

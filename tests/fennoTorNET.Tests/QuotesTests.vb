@@ -37,6 +37,24 @@ Public Class QuotesTests
     End Sub
 
     <Fact>
+    Public Sub QuotesFormOpensFromMenuAndClosesOnDong()
+        NewDatabase("")
+        Dim forms = Global.fennoTor.NET.My.MyProject.Forms
+        Dim main = forms.frmMain
+        main.Show()
+        Dim shown As Boolean = False
+        ' The dialog's own message loop runs this, while the menu item's click has not returned.
+        main.BeginInvoke(Sub()
+                             shown = forms.frmAdd.Visible
+                             forms.frmAdd.btBoQua.PerformClick()
+                         End Sub)
+        main.mnuDanhNgon.PerformClick()
+        Assert.True(shown)
+        Assert.False(forms.frmAdd.Visible)
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub GetIDInsertGivesLowestFreeId()
         Dim add As New frmAdd
         NewDatabase("insert into tSoftware(sID, sSoftware) values (0, 'a'), (1, 'b'), (3, 'c');")
