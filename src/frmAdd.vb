@@ -74,10 +74,8 @@ Public Class frmAdd
         btAdd.Enabled = True
         btMod.Enabled = True
         btUpdate.Enabled = False
-        ' Index 0 is treated like no selection; the value copied is the list text, not an id from
-        ' lsID.
-        If lsDN.SelectedIndex > 0 Then
-            txID.Text = lsDN.Items(lsDN.SelectedIndex)
+        If lsDN.SelectedIndex >= 0 Then
+            txID.Text = lsID.Items(lsDN.SelectedIndex)
         Else
             txID.Text = ""
         End If
@@ -89,13 +87,13 @@ Public Class frmAdd
     Private Sub AddNew()
         Dim ID As Integer, root As Integer
         Dim strSoftWare As String, strDes As String, strfolderFile$
-        ID = GetIDInsert("Select * from danhngon", "sid")
+        ID = GetIDInsert("Select * from tSoftware", "sid")
 
         strSoftWare = txDanhNgon.Text
         strDes = txDes.Text
         strfolderFile = txAuthor.Text
         ' Fields are cleared and the form closed only after the insert succeeds; an exception
-        ' leaves the form open with its text in place.
+        ' leaves the form open with its text in place and says so in a message box.
         Try
             DB = New OleDbConnection(strPath)
             DB.Open()
@@ -119,7 +117,9 @@ Public Class frmAdd
             Me.Close()
             frmMain.Focus()
         Catch ex As Exception
-
+            DB.Close()
+            DB.Dispose()
+            MsgBox("Không lưu được danh ngôn!" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "Thông báo!")
         End Try
 
     End Sub

@@ -37,6 +37,34 @@ Public Class QuotesTests
     End Sub
 
     <Fact>
+    Public Sub QuoteNotSavedInLockedDatabaseGetsMessage()
+        NewDatabase("")
+        Dim add As New frmAdd
+        add.Show()
+        add.txDanhNgon.Text = "Có công mài sắt, có ngày nên kim."
+        add.txAuthor.Text = "Khuyết danh"
+        ' Another program holds the database's write lock until its input ends; the insert gives up
+        ' after its 30 s timeout.
+        Dim other = Process.Start(New ProcessStartInfo("sqlite3", """" & IO.Path.Combine(folder, "telbeZa_Calendar_data.mdb") & """") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        other.StandardInput.WriteLine("begin immediate; select 'locked';")
+        Assert.Equal("locked", other.StandardOutput.ReadLine())
+        Dim message As String = Nothing
+        ' The message box's own message loop runs this, while the click has not returned.
+        add.BeginInvoke(Sub()
+                            Dim box As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                            message = box.Text
+                            box.Close()
+                        End Sub)
+        add.btAdd.PerformClick()
+        other.StandardInput.Close()
+        other.WaitForExit()
+        Assert.Equal("Thông báo!", message)
+        Assert.False(add.IsDisposed)
+        Assert.Equal("Khuyết danh", add.txAuthor.Text)
+        add.Close()
+    End Sub
+
+    <Fact>
     Public Sub QuotesFormOpensFromMenuAndClosesOnDong()
         NewDatabase("")
         Dim forms = Global.fennoTor.NET.My.MyProject.Forms
