@@ -1,14 +1,14 @@
 Public Class QuotesTests
     Private ReadOnly folder As String = IO.Path.GetDirectoryName(GetType(frmAdd).Assembly.Location)
+    Private ReadOnly database As String = IO.Path.Combine(folder, "telbeZa_Calendar_data.mdb")
 
     ''' <summary>
     ''' A new quotes database from the shipped schema, with the SQL given run after it.
     ''' </summary>
     Private Sub NewDatabase(ByVal sql As String)
-        Dim db As String = IO.Path.Combine(folder, "telbeZa_Calendar_data.mdb")
-        IO.File.Delete(db)
+        IO.File.Delete(database)
         Dim schema As String = IO.Path.Combine(folder, "telbeZa_Calendar_data.sql")
-        Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & db & """ "".read '" & schema & "'"" """ & sql & """") With {.UseShellExecute = False})
+        Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & database & """ "".read '" & schema & "'"" """ & sql & """") With {.UseShellExecute = False})
         p.WaitForExit()
         Assert.Equal(0, p.ExitCode)
     End Sub
@@ -45,7 +45,7 @@ Public Class QuotesTests
         add.txAuthor.Text = "Khuyết danh"
         ' Another program holds the database's write lock until its input ends; the insert gives up
         ' after its 30 s timeout.
-        Dim other = Process.Start(New ProcessStartInfo("sqlite3", """" & IO.Path.Combine(folder, "telbeZa_Calendar_data.mdb") & """") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim other = Process.Start(New ProcessStartInfo("sqlite3", """" & database & """") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
         other.StandardInput.WriteLine("begin immediate; select 'locked';")
         Assert.Equal("locked", other.StandardOutput.ReadLine())
         Dim message As String = Nothing
