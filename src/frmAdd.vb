@@ -6,11 +6,11 @@ Public Class frmAdd
     Dim fState As Integer
     Private Sub frmAdd_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Call btSave_Click(sender, e)
+            Call btAdd_Click(sender, e)
         End If
     End Sub
 
-    Private Sub frmEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call LoadDN()
     End Sub
 
@@ -36,7 +36,7 @@ Public Class frmAdd
 
     End Sub
 
-    Private Sub btSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAdd.Click
+    Private Sub btAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAdd.Click
         If Trim(txDanhNgon.Text) <> "" Then
             ' An empty author makes the click do nothing, with no message; the user types the
             ' author in txAuthor.
@@ -86,12 +86,12 @@ Public Class frmAdd
     End Sub
     Private Sub AddNew()
         Dim ID As Integer, root As Integer
-        Dim strSoftWare As String, strDes As String, strfolderFile$
+        Dim strDanhNgon As String, strDes As String, strAuthor$
         ID = GetIDInsert("Select * from tSoftware", "sid")
 
-        strSoftWare = txDanhNgon.Text
+        strDanhNgon = txDanhNgon.Text
         strDes = txDes.Text
-        strfolderFile = txAuthor.Text
+        strAuthor = txAuthor.Text
         ' Fields are cleared and the form closed only after the insert succeeds; an exception
         ' leaves the form open with its text in place and says so in a message box.
         Try
@@ -104,9 +104,9 @@ Public Class frmAdd
             DC.Parameters.AddWithValue("@sID", ID)
             ' root is never assigned, so sRoot is stored as 0.
             DC.Parameters.AddWithValue("@sRoot", root)
-            DC.Parameters.AddWithValue("@sSoftware", strSoftWare)
+            DC.Parameters.AddWithValue("@sSoftware", strDanhNgon)
             DC.Parameters.AddWithValue("@sDes", strDes)
-            DC.Parameters.AddWithValue("@sFolderFile", strfolderFile)
+            DC.Parameters.AddWithValue("@sFolderFile", strAuthor)
             DC.Connection = DB
             DC.ExecuteNonQuery()
             DC.Parameters.Clear()
@@ -176,7 +176,7 @@ Public Class frmAdd
         DC.CommandText = sqlString
         DR = DC.ExecuteReader
         While DR.Read
-            lsID.Items.Add(DR("" & name & ""))
+            lsID.Items.Add(DR(name))
         End While
         For i = 0 To ds.Tables(0).Rows.Count - 1
             If lsID.Items.IndexOf(i) = -1 Then
@@ -196,15 +196,15 @@ Public Class frmAdd
     End Sub
 
 
-    Private Sub txName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txDanhNgon.KeyDown
+    Private Sub txDanhNgon_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txDanhNgon.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Call btSave_Click(sender, e)
+            Call btAdd_Click(sender, e)
         End If
     End Sub
 
     Private Sub txDes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txDes.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Call btSave_Click(sender, e)
+            Call btAdd_Click(sender, e)
         End If
     End Sub
 
