@@ -1,7 +1,7 @@
 Imports System.Diagnostics, System.IO
 Public NotInheritable Class frmAbout
 
-    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 #Region ":: FORM : EVENTLOAD : INITIALIZES ::"
         ' Initialize the AboutBox to display the product information from the assembly information.
