@@ -14,7 +14,7 @@ Public Class frmView
         ' can keep text from an earlier call.
         On Error Resume Next
 
-        Dim AA As Date = New Date(nam, thang, ngay)
+        Dim ngayDuong As Date = New Date(nam, thang, ngay)
         With mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7)
             Me.iNgayA = .fdLunarDate.fdDay
         End With
@@ -27,14 +27,14 @@ Public Class frmView
 
         ' A month counts as long ("đủ") when dMonthLenght is over 29, so 30 gives "đủ" and 29
         ' gives "thiếu".
-        Me.strView = "Dương lịch: " & Format(AA.Day, "00") & "/" & Format(AA.Month, "00") & "/" & Format(AA.Year, "00") & vbNewLine & vbNewLine & "Âm lịch:" & " (" & iNgayA & "/" & iThangA & "/" & iNamA & ")" & vbNewLine & "Ngày " & iNgayA & _
+        Me.strView = "Dương lịch: " & Format(ngayDuong.Day, "00") & "/" & Format(ngayDuong.Month, "00") & "/" & Format(ngayDuong.Year, "00") & vbNewLine & vbNewLine & "Âm lịch:" & " (" & iNgayA & "/" & iThangA & "/" & iNamA & ")" & vbNewLine & "Ngày " & iNgayA & _
             ", " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sVMonthName.ToLower & " (" & IIf(mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).dMonthLenght > 29, "đủ", "thiếu") & ")" & _
             ", năm " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sYearCanChi & vbNewLine & vbNewLine & "Giờ: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sHourCanChi & vbNewLine & "Ngày: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sDayCanChi & _
             vbNewLine & "Tháng: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sMonthCanChi & vbNewLine & "Năm: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sYearCanChi & vbNewLine & vbNewLine & "Tiết khí: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sTietKhi
 
         ' Same facts as strView with fewer blank lines and the hour, day, month and year names on
         ' one line.
-        Me.strView2 = "Dương lịch: " & Format(AA.Day, "00") & "/" & Format(AA.Month, "00") & "/" & Format(AA.Year, "00") & vbNewLine & "Âm lịch:" & " (" & iNgayA & "/" & iThangA & "/" & iNamA & ")" & vbNewLine & "Ngày " & iNgayA & _
+        Me.strView2 = "Dương lịch: " & Format(ngayDuong.Day, "00") & "/" & Format(ngayDuong.Month, "00") & "/" & Format(ngayDuong.Year, "00") & vbNewLine & "Âm lịch:" & " (" & iNgayA & "/" & iThangA & "/" & iNamA & ")" & vbNewLine & "Ngày " & iNgayA & _
                ", " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sVMonthName.ToLower & " (" & IIf(mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).dMonthLenght > 29, "đủ", "thiếu") & ")" & _
                ", năm " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sYearCanChi & vbNewLine & "Giờ: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sHourCanChi & ", ngày: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sDayCanChi & _
                ", tháng: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sMonthCanChi & ", năm: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sYearCanChi & vbNewLine & "Tiết khí: " & mLunarDate.GetAllLunarInfo(ngay, thang, nam, 7).sTietKhi
